@@ -18,7 +18,7 @@ Public Class MainFormTests
     <Theory, InlineData("Back"), InlineData("Fore")>
     Public Sub Sliders_MoveTheirOwnChannelAndKeepTheOthers(side As String)
         Using frm = Started()
-            Dim expected = If(side = "Back", BackDefault, ForeDefault).ToArray()
+            Dim expected = Defaults(side).ToArray()
             For channel = 0 To 2
                 Dim slider = CType(Find(frm, "trkbar_" & side & "_" & "RGB"(channel)), TrackBar)
                 slider.Value = 10 + channel
@@ -26,7 +26,7 @@ Public Class MainFormTests
                 expected(channel) = 10 + channel
                 AssertColour(frm, side, expected)
             Next
-            AssertColour(frm, If(side = "Back", "Fore", "Back"), If(side = "Back", ForeDefault, BackDefault))
+            AssertColour(frm, Other(side), Defaults(Other(side)))
         End Using
     End Sub
 
@@ -41,7 +41,7 @@ Public Class MainFormTests
             frm.ColorDialog.Color = Color.FromArgb(200, 100, 50)
             Assert.Equal("Color", Answer(AddressOf button.PerformClick, "Cancel"))
             AssertColour(frm, side, {12, 34, 56})
-            AssertColour(frm, If(side = "Back", "Fore", "Back"), If(side = "Back", ForeDefault, BackDefault))
+            AssertColour(frm, Other(side), Defaults(Other(side)))
         End Using
     End Sub
 
@@ -70,6 +70,14 @@ Public Class MainFormTests
         Dim frm As New frm_Main_Program
         frm.Show()
         Return frm
+    End Function
+
+    Private Shared Function Defaults(side As String) As Integer()
+        Return If(side = "Back", BackDefault, ForeDefault)
+    End Function
+
+    Private Shared Function Other(side As String) As String
+        Return If(side = "Back", "Fore", "Back")
     End Function
 
     Private Shared Function Find(parent As Control, name As String) As Control
