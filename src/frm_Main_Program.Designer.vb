@@ -50,8 +50,8 @@ Partial Class frm_Main_Program
         Me.btn_Help = New System.Windows.Forms.Button()
         Me.btn_About = New System.Windows.Forms.Button()
         Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Help2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ColorDialog = New System.Windows.Forms.ColorDialog()
         Me.Label1 = New System.Windows.Forms.Label()
@@ -359,17 +359,17 @@ Partial Class frm_Main_Program
         Me.TextBox8.Text = "www.bluepine.example"
         Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
+        'HelpToolStripMenuItem
+        '
+        Me.HelpToolStripMenuItem.Name = "HelpToolStripMenuItem"
+        Me.HelpToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
+        Me.HelpToolStripMenuItem.Text = "Help"
+        '
         'AboutToolStripMenuItem
         '
         Me.AboutToolStripMenuItem.Name = "AboutToolStripMenuItem"
-        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(44, 20)
-        Me.AboutToolStripMenuItem.Text = "Help"
-        '
-        'Help2ToolStripMenuItem
-        '
-        Me.Help2ToolStripMenuItem.Name = "Help2ToolStripMenuItem"
-        Me.Help2ToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
-        Me.Help2ToolStripMenuItem.Text = "About"
+        Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
+        Me.AboutToolStripMenuItem.Text = "About"
         '
         'PictureBox1
         '
@@ -492,8 +492,8 @@ Partial Class frm_Main_Program
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents TextBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Help2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents trkbar_Fore_R As System.Windows.Forms.TrackBar
     Friend WithEvents trkbar_Fore_B As System.Windows.Forms.TrackBar
