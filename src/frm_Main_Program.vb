@@ -21,7 +21,7 @@ Public Class frm_Main_Program
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
     End Sub
-    Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Color_Sample.TextChanged
+    Private Sub txt_Color_Sample_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txt_Color_Sample.TextChanged
 
     End Sub
     ''' <summary>
